@@ -254,16 +254,17 @@ Public Class Formフォルダ生成
         End With
     End Sub
     Private Sub AZ指定時実行()
-        ' Asc takes the first character of each box, e.g. "A" = 65 and "Z" = 90, giving 26 names.
-        ' The boxes are editable, so any typed character is accepted.
-        Dim i1 As Integer = Asc(ComboBox_A.Text)
-        Dim i2 As Integer = Asc(ComboBox_Z.Text)
+        ' AscW takes the first character of each box, e.g. "A" = 65 and "Z" = 90, giving 26 names.
+        ' The boxes are editable, so any typed character is accepted; an empty box makes nothing.
+        If ComboBox_A.Text = "" OrElse ComboBox_Z.Text = "" Then Return
+        Dim i1 As Integer = AscW(ComboBox_A.Text)
+        Dim i2 As Integer = AscW(ComboBox_Z.Text)
         With ProgressBar1
             .Minimum = i1
             .Maximum = i2
             For j As Integer = i1 To i2
                 .Value = j
-                If Not Me.MakeFolder(Me.GetFolderNameA_Z(Chr(j))) Then Exit For
+                If Not Me.MakeFolder(Me.GetFolderNameA_Z(ChrW(j))) Then Exit For
             Next
         End With
     End Sub
@@ -273,7 +274,7 @@ Public Class Formフォルダ生成
             ' The count includes both ends: the default range from today to today+6 gives 7 names.
             Dim kazu As Integer = DateDiff(DateInterval.Day, ymd, DateTimePicker2.Value) + 1
             .Minimum = 1
-            .Maximum = kazu
+            .Maximum = Math.Max(kazu, 0)
             For j As Integer = 1 To kazu
                 .Value = j
                 If Not Me.MakeFolder(Me.GetFolderName日付(ymd)) Then Exit For
@@ -289,7 +290,7 @@ Public Class Formフォルダ生成
             ' is before the start, the loop runs zero times.
             Dim kazu As Integer = DateDiff(DateInterval.Month, ymd1, ymd2) + 1
             .Minimum = 1
-            .Maximum = kazu
+            .Maximum = Math.Max(kazu, 0)
             For j As Integer = 1 To kazu
                 .Value = j
                 ' The month is passed as a string to match GetFolderName月日, which also takes the

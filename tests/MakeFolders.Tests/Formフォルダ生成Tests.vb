@@ -1,5 +1,7 @@
+Imports System.Globalization
 Imports System.IO
 Imports System.Reflection
+Imports System.Threading
 Imports System.Windows.Forms
 Imports MakeFolders
 Imports Xunit
@@ -49,6 +51,16 @@ Public Class Formフォルダ生成Tests
         form.NumericUpDown1.Value = 5
         form.NumericUpDown2.Value = 3
         Assert.Empty(実行())
+        form.TabControl.SelectedIndex = 2
+        form.DateTimePicker1.Value = #5/3/2019#
+        form.DateTimePicker2.Value = #5/1/2019#
+        Assert.Empty(実行())
+        form.TabControl.SelectedIndex = 3
+        form.NumericUpDown年1.Value = 2025
+        form.ComboBox月1.Text = "3"
+        form.NumericUpDown年2.Value = 2025
+        form.ComboBox月2.Text = "1"
+        Assert.Empty(実行())
     End Sub
 
     <Fact>
@@ -59,6 +71,18 @@ Public Class Formフォルダ生成Tests
         form.ComboBoxAZ種別.SelectedItem = "ａｂｃ"
         Assert.Equal("ｃ ～ ｅ", form.Label実行説明.Text)
         Assert.Equal({"ｃ", "ｄ", "ｅ"}, 実行())
+        ' Full-width letters typed on a Japanese system.
+        Dim culture As CultureInfo = Thread.CurrentThread.CurrentCulture
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("ja-JP")
+        Try
+            form.ComboBox_A.Text = "ｘ"
+            form.ComboBox_Z.Text = "ｙ"
+            Assert.Equal({"ｃ", "ｄ", "ｅ", "ｘ", "ｙ"}, 実行())
+        Finally
+            Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        form.ComboBox_A.Text = ""
+        Assert.Equal(5, 実行().Length)
     End Sub
 
     <Fact>
