@@ -95,7 +95,7 @@ Public Class Formフォルダ生成
     End Sub
 #End Region
 #Region "日付処理"
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox日付後付加.TextChanged
+    Private Sub TextBox日付後付加_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox日付後付加.TextChanged
         Call 実行説明表示()
     End Sub
     Private Sub ComboBox日付フォーマット_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox日付フォーマット.TextChanged
