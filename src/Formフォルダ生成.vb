@@ -174,8 +174,8 @@ Public Class Formフォルダ生成
                 Label実行説明.Text = Me.GetFolderName日付(DateTimePicker1.Value) _
                       & " ～ " & Me.GetFolderName日付(DateTimePicker2.Value)
             Case 3
-                Label実行説明.Text = Me.GetFolderName月日(NumericUpDown年1.Value, ComboBox月1.Text) _
-                      & " ～ " & Me.GetFolderName月日(NumericUpDown年2.Value, ComboBox月2.Text)
+                Label実行説明.Text = Me.GetFolderName年月(NumericUpDown年1.Value, ComboBox月1.Text) _
+                      & " ～ " & Me.GetFolderName年月(NumericUpDown年2.Value, ComboBox月2.Text)
         End Select
     End Sub
 
@@ -210,7 +210,7 @@ Public Class Formフォルダ生成
         Return Me.TextBox日付前付加.Text & Me.日付toString(ymd, Me.ComboBox日付フォーマット.Text) _
                & Me.TextBox日付後付加.Text & Me.拡張子
     End Function
-    Private Function GetFolderName月日(ByVal 年 As Integer, ByVal 月 As String) As String
+    Private Function GetFolderName年月(ByVal 年 As Integer, ByVal 月 As String) As String
         ' The year and month are joined into a string such as "2024/4/01" and converted to Date,
         ' so the month may be "4" or "04".
         Dim ym As Date = 年 & "/" & 月 & "/01"
@@ -293,9 +293,9 @@ Public Class Formフォルダ生成
             .Maximum = Math.Max(kazu, 0)
             For j As Integer = 1 To kazu
                 .Value = j
-                ' The month is passed as a string to match GetFolderName月日, which also takes the
+                ' The month is passed as a string to match GetFolderName年月, which also takes the
                 ' combo box text.
-                If Not Me.MakeFolder(Me.GetFolderName月日(ymd1.Year, ymd1.Month.ToString)) Then Exit For
+                If Not Me.MakeFolder(Me.GetFolderName年月(ymd1.Year, ymd1.Month.ToString)) Then Exit For
                 ymd1 = ymd1.AddMonths(1)
             Next
         End With
